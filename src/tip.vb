@@ -1,0 +1,6 @@
+''' <summary>
+''' Adds no behaviour; only the designer-generated layout applies.
+''' </summary>
+Public Class tip
+
+End Class
