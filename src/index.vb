@@ -47,7 +47,7 @@ Public Class index
         ltitolo.Visible = True
         angle = False
         shift = False
-        load2.Show()
+        tip.Show()
         Me.Text = "Project Calculator " & Application.ProductVersion
         operazione = ""
         stato = True
@@ -671,7 +671,7 @@ Public Class index
         tuno.Text = tuno.Text & "9"
     End Sub
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
-        info.Show()
+        AboutForm.Show()
     End Sub
     Private Sub PiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PiToolStripMenuItem.Click
         tuno.Text = Math.PI
@@ -715,7 +715,7 @@ Public Class index
         End If
     End Sub
     Private Sub VersionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VersionToolStripMenuItem.Click
-        info.Show()
+        AboutForm.Show()
     End Sub
     Private Sub DivisionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DivisionToolStripMenuItem.Click
         div2.Show()
