@@ -477,7 +477,7 @@ Public Class index
             punto()
             a = Val(tuno.Text)
             If shift = True Then
-                tuno.Text = Math.Tanh(a)
+                tuno.Text = Math.Asin(a)
             Else
                 tuno.Text = Math.Sin(a)
             End If
@@ -492,7 +492,7 @@ Public Class index
             punto()
             a = Val(tuno.Text)
             If shift = True Then
-                tuno.Text = Math.Cosh(a)
+                tuno.Text = Math.Acos(a)
             Else
                 tuno.Text = Math.Cos(a)
             End If
