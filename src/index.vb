@@ -546,7 +546,7 @@ Public Class index
                 Case "moltiplicazione"
                     tuno.Text = a * ((b * a)) / 100
                 Case "divisione"
-                    tuno.Text = a / ((b * a)) / 100
+                    tuno.Text = a / ((b * a) / 100)
                 Case Else
                     MsgBox("Operation not valid", vbExclamation, "Error")
             End Select
