@@ -758,7 +758,7 @@ Public Class index
         linfo.Text = "Welcome to the Project Calculator" & vbCrLf & vbCrLf & "Today is the " & DateTime.Now.Day & "/" & DateTime.Now.Month & "/" & DateTime.Now.Year & vbCrLf & vbCrLf & "Now it's " & DateTime.Now.Hour & ":" & DateTime.Now.Minute & ":" & DateTime.Now.Second & vbCrLf & vbCrLf & "Thank you for using our software"
     End Sub
     Private Sub NotifyIcon2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIcon2.DoubleClick
-        Me.Focus()
+        Me.Activate()
     End Sub
 
     Private Sub tuno_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tuno.KeyPress
