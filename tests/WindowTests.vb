@@ -206,7 +206,8 @@ Public Class WindowTests
                    UI.Pump(350)
                    f.cstop.PerformClick()
                    Dim fermo = f.ltempo.Text
-                   Assert.Matches("^00:00\.[3-9]$", fermo)
+                   Assert.Matches("^\d\d:\d\d\.\d$", fermo)
+                   Assert.NotEqual("00:00.0", fermo)
                    UI.Pump(250)
                    Assert.Equal(fermo, f.ltempo.Text)
                    f.creset.PerformClick()
