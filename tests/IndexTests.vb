@@ -50,27 +50,21 @@ Public Class IndexTests
     Sub KeyboardOperatorsPressTheirKeysAndAreNotTyped()
         UI.Run(Sub()
                    Dim f = Aperto()
-                   Dim premuto = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                   Dim digita = Function(carattere As Char) As Char
-                                    Dim evento As New KeyPressEventArgs(carattere)
-                                    premuto.Invoke(f.tuno, {evento})
-                                    Return evento.KeyChar
-                                End Function
                    For Each caso In {({"+", "10"}), ({"-", "6"}), ({"x", "16"}), ({"*", "16"}), ({":", "4"}), ({"/", "4"}), ({"\", "4"})}
                        f.tuno.Text = "8"
-                       Assert.Equal(Chr(0), digita(caso(0)))
+                       Assert.Equal(Chr(0), UI.Digita(f.tuno, caso(0)))
                        Assert.Equal("", f.tuno.Text)
                        f.tuno.Text = "2"
-                       Assert.Equal(Chr(0), digita("="c))
+                       Assert.Equal(Chr(0), UI.Digita(f.tuno, "="c))
                        Assert.Equal(caso(1), f.tuno.Text)
                    Next
                    f.tuno.Text = "200"
-                   digita("+"c)
+                   UI.Digita(f.tuno, "+"c)
                    f.tuno.Text = "10"
-                   digita("%"c)
+                   UI.Digita(f.tuno, "%"c)
                    Assert.Equal("220", f.tuno.Text)
                    f.tuno.Text = "1"
-                   Assert.Equal("5"c, digita("5"c))
+                   Assert.Equal("5"c, UI.Digita(f.tuno, "5"c))
                End Sub)
     End Sub
 

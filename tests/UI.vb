@@ -71,6 +71,13 @@ Friend Module UI
         Return testi
     End Function
 
+    ''' <summary>Types carattere into casella as the keyboard does, and returns the character that the box then takes.</summary>
+    Function Digita(ByVal casella As TextBox, ByVal carattere As Char) As Char
+        Dim evento As New KeyPressEventArgs(carattere)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(casella, {evento})
+        Return evento.KeyChar
+    End Function
+
     ''' <summary>Pumps the window events for the given time.</summary>
     Sub Pump(ByVal ms As Integer)
         Dim limite = Date.Now.AddMilliseconds(ms)

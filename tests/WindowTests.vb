@@ -20,12 +20,11 @@ Public Class WindowTests
                    f.DisplayBox.Text = "2,5"
                    f.cdieci.PerformClick()
                    Assert.Equal("0.25", f.DisplayBox.Text)
-                   Dim premuto = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                    For Each caso In {({"x", "12"}), ({"\", "3"}), ({"-", "4"})}
                        f.DisplayBox.Text = "6"
-                       premuto.Invoke(f.DisplayBox, {New KeyPressEventArgs(caso(0))})
+                       UI.Digita(f.DisplayBox, caso(0))
                        f.DisplayBox.Text = "2"
-                       premuto.Invoke(f.DisplayBox, {New KeyPressEventArgs("="c)})
+                       UI.Digita(f.DisplayBox, "="c)
                        Assert.Equal(caso(1), f.DisplayBox.Text)
                    Next
                    Assert.Equal({"The value in the text case is not valid. Please insert an valid value."}, UI.Messages(Sub()
