@@ -106,12 +106,12 @@ Public Class analisi
                         ControlChars.NewLine & "Cos: " & Math.Cos(n) &
                         ControlChars.NewLine & "Tan: " & Math.Tan(n)
                     ElseIf n < 360 Or n = 360 Then
-                        Dim n2 As Long
-                        n2 = ((2 * Math.PI * n) / 260)
+                        Dim n2 As Double
+                        n2 = ((2 * Math.PI * n) / 360)
                         ResultLabel.Text = ResultLabel.Text &
-                        "Sin: " & Math.Sin(n) &
-                        ControlChars.NewLine & "Cos: " & Math.Cos(n) &
-                        ControlChars.NewLine & "Tan: " & Math.Tan(n)
+                        "Sin: " & Math.Sin(n2) &
+                        ControlChars.NewLine & "Cos: " & Math.Cos(n2) &
+                        ControlChars.NewLine & "Tan: " & Math.Tan(n2)
                     Else
                         ResultLabel.Text = ResultLabel.Text &
                         ControlChars.NewLine & "The number is not an angle"

@@ -107,7 +107,7 @@ Public Class div2
         Do
             If pb < divisore Then
                 qb = qb + 1
-                t1 = Mid(CStr(dividendo), cont, qb)
+                t1 = CStr(pb) & Mid(CStr(dividendo), cont + qb - 1, 1)
                 pb = Val(t1)
 
                 div = div + 1

@@ -293,6 +293,7 @@ Public Class index
         ElseIf IsNumeric(tuno.Text) = False Then
             MsgBox("The value in the text case is not valid. Please insert an valid value.", vbExclamation, "Error")
         Else
+            punto()
             m = Val(tuno.Text)
             tuno.Text = ""
         End If
@@ -303,6 +304,7 @@ Public Class index
         ElseIf IsNumeric(tuno.Text) = False Then
             MsgBox("The value in the text case is not valid. Please insert an valid value.", vbExclamation, "Error")
         Else
+            punto()
             m2 = Val(tuno.Text)
             tuno.Text = ""
         End If
@@ -446,6 +448,7 @@ Public Class index
         ElseIf IsNumeric(tuno.Text) = False Then
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
+            punto()
             a = Val(tuno.Text)
             If (a < 0 Or a > 360) Then
                 MsgBox("Error. The number is not an angle.", vbExclamation, "Error")
@@ -460,6 +463,7 @@ Public Class index
         ElseIf IsNumeric(tuno.Text) = False Then
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
+            punto()
             a = Val(tuno.Text)
             If a < 0 Or a > 2 * Math.PI Then
                 MsgBox("Error. The angle must be inserted in radiants.", vbExclamation, "Error")
@@ -536,6 +540,7 @@ Public Class index
         ElseIf IsNumeric(tuno.Text) = False Then
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
+            punto()
             b = Val(tuno.Text)
             tuno.Text = ""
             Select Case operazione

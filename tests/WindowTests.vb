@@ -157,6 +157,8 @@ Public Class WindowTests
                    Assert.Equal(Join({"125  :  5 = 25", "10", "----", " 25", "25", "----", " 0"}, vbNewLine), f.lris.Text)
                    dividi("100", "7")
                    Assert.Equal(Join({"100  :  7 = 14", "7", "----", " 30", "28", "----", " 2"}, vbNewLine), f.lris.Text)
+                   dividi("9876", "32")
+                   Assert.Equal(Join({"9876  :  32 = 308", "96", "----", " 27", "256", "----", " 20"}, vbNewLine), f.lris.Text)
                    Assert.Equal({"The values must be positive and > 0"}, dividi("100", "0"))
                    Assert.Equal({"Insert an integer value in the first box"}, dividi("2,5", "2"))
                End Sub)
@@ -173,10 +175,11 @@ Public Class WindowTests
                                   End Function
                    Assert.Equal(Join({"Analyzed number: 12", "Integer Number", "Positive Number", "Dividing of the number: 1, 2, 3, 4, 6, 12",
                                       "Type of the number:Divisible number for 2", "Decomposition to factors first:  2 2 3",
-                                      "Sin: " & Math.Sin(12), "Cos: " & Math.Cos(12), "Tan: " & Math.Tan(12), "Log: " & Math.Log(12)}, vbCrLf), analizza("12"))
+                                      "Sin: " & Math.Sin(Math.PI / 15), "Cos: " & Math.Cos(Math.PI / 15), "Tan: " & Math.Tan(Math.PI / 15), "Log: " & Math.Log(12)}, vbCrLf), analizza("12"))
                    Assert.Equal(Join({"Analyzed number: 5", "Integer Number", "Positive Number", "Dividing of the number: 1, 5",
                                       "Type of the number:prime number", "Decomposition to factors first:  5", "",
                                       "Sin: " & Math.Sin(5), "Cos: " & Math.Cos(5), "Tan: " & Math.Tan(5), "Log: " & Math.Log(5)}, vbCrLf), analizza("5"))
+                   Assert.Contains(vbCrLf & "Sin: 0.5" & vbCrLf, analizza("30"))
                    Assert.EndsWith(vbCrLf & "The number is not an angle" & vbCrLf & "Log: " & Math.Log(400), analizza("400"))
                    Assert.Equal("Analyzed number: 2.5" & vbCrLf & "Decimal Number" & vbCrLf, analizza("2,5"))
                    Assert.Equal("Analyzed number: -3" & vbCrLf & "Integer Number" & vbCrLf & "Negative Number" & vbCrLf, analizza("-3"))
