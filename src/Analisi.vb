@@ -89,8 +89,9 @@ Public Class analisi
             If n = Int(n) Then
                 'facciamo le operazioni che sono adatte ai numeri interi
                 ResultLabel.Text = ResultLabel.Text & "Integer Number" & ControlChars.NewLine
-                ' Replaces the whole text, so 0 and 1 show no "Integer Number" line.
-                If n = 1 Or n = 0 Then
+                ' Replaces the whole text, so 0, 1 and numbers past the Long range show no
+                ' "Integer Number" line.
+                If n = 1 Or n = 0 Or n >= Long.MaxValue Then
                     ResultLabel.Text = "Unable to do the analysis"
                 ElseIf n > 0 And n <> 1 Then
                     'trovo il numero primo del numero selezionato

@@ -112,6 +112,8 @@ Public Class angles
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        RadioButton1.Checked = False
+        RadioButton2.Checked = False
         ' Clearing the operation makes Calculate ask for one again before the next result.
         operazione = ""
         FirstDegrees.Text = ""

@@ -224,14 +224,14 @@ Public Class index
                             End If
                             Do
                                 cont = cont + 1
-                                If (a Mod cont = 0 And b Mod cont = 0 And cont <> 1) Then
+                                If (a Mod cont = 0 And b Mod cont = 0) Then
                                     tuno.Text = cont
                                 End If
                             Loop Until cont > y
                         End If
                     End If
                 Case "mcm"
-                    If (a <> Fix(a) Or a < 0) Then
+                    If (a <> Fix(a) Or a < 0 Or b = 0) Then
                         MsgBox("Insert an integer positive value", vbExclamation, "Error")
                     Else
                         tuno.Text = ""
@@ -261,8 +261,8 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert an valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
-            tuno.Text = Math.Sqrt(a)
+            d = Val(tuno.Text)
+            tuno.Text = Math.Sqrt(d)
         End If
     End Sub
     Private Sub cquadrato_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cquadrato.Click
@@ -272,8 +272,8 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert an valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
-            tuno.Text = a * a
+            d = Val(tuno.Text)
+            tuno.Text = d * d
         End If
     End Sub
     Private Sub ccubo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ccubo.Click
@@ -283,8 +283,8 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert an valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
-            tuno.Text = a * a * a
+            d = Val(tuno.Text)
+            tuno.Text = d * d * d
         End If
     End Sub
     Private Sub cm_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cm.Click
@@ -332,8 +332,8 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
-            tuno.Text = a / 2
+            d = Val(tuno.Text)
+            tuno.Text = d / 2
         End If
     End Sub
     Private Sub cterzi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cterzi.Click
@@ -343,8 +343,8 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
-            tuno.Text = a / 3
+            d = Val(tuno.Text)
+            tuno.Text = d / 3
         End If
     End Sub
     Private Sub cdecimi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cdecimi.Click
@@ -354,8 +354,8 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
-            tuno.Text = a / 10
+            d = Val(tuno.Text)
+            tuno.Text = d / 10
         End If
     End Sub
     Private Sub ccentesimi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ccentesimi.Click
@@ -365,8 +365,8 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
-            tuno.Text = a / 100
+            d = Val(tuno.Text)
+            tuno.Text = d / 100
         End If
     End Sub
     Private Sub cmillesimi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmillesimi.Click
@@ -376,8 +376,8 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
-            tuno.Text = a / 1000
+            d = Val(tuno.Text)
+            tuno.Text = d / 1000
         End If
     End Sub
     Private Sub cunosux_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cunosux.Click
@@ -387,10 +387,10 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
+            d = Val(tuno.Text)
             If stato = True Then
-                c = a
-                tuno.Text = 1 / a
+                c = d
+                tuno.Text = 1 / d
                 stato = False
             Else
                 tuno.Text = c
@@ -423,8 +423,8 @@ Public Class index
         ElseIf (Val(tuno.Text) <> Fix(Val(tuno.Text)) Or Val(tuno.Text) < 0) Then
             MsgBox("Insert an integer positive value", vbExclamation, "Error")
         Else
-            a = Val(tuno.Text)
-            tuno.Text = div(a)
+            d = Val(tuno.Text)
+            tuno.Text = div(d)
         End If
     End Sub
     Private Sub cscomp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cscomp.Click
@@ -432,11 +432,11 @@ Public Class index
             MsgBox("Attention. The text case is empty. Please insert a value.", vbExclamation, "Error")
         ElseIf IsNumeric(tuno.Text) = False Then
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
-        ElseIf (Val(tuno.Text) <> Fix(Val(tuno.Text)) Or Val(tuno.Text) < 0) Then
+        ElseIf (Val(tuno.Text) <> Fix(Val(tuno.Text)) Or Val(tuno.Text) <= 0) Then
             MsgBox("Insert an integer positive value", vbExclamation, "Error")
         Else
-            a = Val(tuno.Text)
-            tuno.Text = scompo(a)
+            d = Val(tuno.Text)
+            tuno.Text = scompo(d)
         End If
     End Sub
     Private Sub cpi_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -449,11 +449,11 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
-            If (a < 0 Or a > 360) Then
+            d = Val(tuno.Text)
+            If (d < 0 Or d > 360) Then
                 MsgBox("Error. The number is not an angle.", vbExclamation, "Error")
             Else
-                tuno.Text = (2 * Math.PI * a) / (360)
+                tuno.Text = (2 * Math.PI * d) / (360)
             End If
         End If
     End Sub
@@ -464,11 +464,11 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
-            If a < 0 Or a > 2 * Math.PI Then
+            d = Val(tuno.Text)
+            If d < 0 Or d > 2 * Math.PI Then
                 MsgBox("Error. The angle must be inserted in radiants.", vbExclamation, "Error")
             Else
-                tuno.Text = (360 * a) / (2 * Math.PI)
+                tuno.Text = (360 * d) / (2 * Math.PI)
             End If
         End If
     End Sub
@@ -479,11 +479,11 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
+            d = Val(tuno.Text)
             If shift = True Then
-                tuno.Text = Math.Asin(a)
+                tuno.Text = Math.Asin(d)
             Else
-                tuno.Text = Math.Sin(a)
+                tuno.Text = Math.Sin(d)
             End If
         End If
     End Sub
@@ -494,11 +494,11 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
+            d = Val(tuno.Text)
             If shift = True Then
-                tuno.Text = Math.Acos(a)
+                tuno.Text = Math.Acos(d)
             Else
-                tuno.Text = Math.Cos(a)
+                tuno.Text = Math.Cos(d)
             End If
         End If
     End Sub
@@ -509,11 +509,11 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
+            d = Val(tuno.Text)
             If shift = True Then
-                tuno.Text = Math.Atan(a)
+                tuno.Text = Math.Atan(d)
             Else
-                tuno.Text = Math.Tan(a)
+                tuno.Text = Math.Tan(d)
             End If
         End If
     End Sub
@@ -526,11 +526,11 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
+            d = Val(tuno.Text)
             If shift = True Then
-                tuno.Text = Math.Log10(a)
+                tuno.Text = Math.Log10(d)
             Else
-                tuno.Text = Math.Log(a)
+                tuno.Text = Math.Log(d)
             End If
         End If
     End Sub
@@ -608,27 +608,27 @@ Public Class index
         ElseIf IsNumeric(tuno.Text) = False Then
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
-            a = Val(tuno.Text)
-            If (a <> Fix(a) Or a < 0) Then
+            d = Val(tuno.Text)
+            If (d <> Fix(d) Or d < 0) Then
                 MsgBox("Insert an integer positive value", vbExclamation, "Error")
             Else
                 punto()
                 tuno.Text = ""
                 cont = 1
-                If a = 1 Then
+                If d = 1 Then
                     tuno.Text = "Prime Number"
-                ElseIf a = 0 Then
+                ElseIf d = 0 Then
                     tuno.Text = "Unable to verificate"
                 Else
                     Do
                         cont = cont + 1
-                        If (a Mod cont = 0 And cont <> a) Then
+                        If (d Mod cont = 0 And cont <> d) Then
                             tuno.Text = "Divisible number for " & cont
                             Exit Do
                         Else
                             tuno.Text = "Prime number"
                         End If
-                    Loop Until cont = a
+                    Loop Until cont = d
                 End If
             End If
         End If
@@ -715,8 +715,8 @@ Public Class index
             MsgBox("The value in the text case is not valid. Please insert a valid value.", vbExclamation, "Error")
         Else
             punto()
-            a = Val(tuno.Text)
-            tuno.Text = a / 5
+            d = Val(tuno.Text)
+            tuno.Text = d / 5
         End If
     End Sub
     Private Sub VersionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VersionToolStripMenuItem.Click
@@ -822,7 +822,7 @@ Public Class index
         Kill(Application.StartupPath & "\version.pc")
         Dim disturbo As Integer = Int(testo)
         Dim disturbo2 As Integer
-        disturbo2 = (Application.ProductVersion)
+        disturbo2 = Val(Application.ProductVersion)
         If disturbo > disturbo2 Then
             Dim scelta As MsgBoxResult
             scelta = MsgBox("A new version of the program is online. Do you want to download it ?", vbQuestion + vbYesNo + vbCritical, "Info")

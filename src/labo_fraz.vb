@@ -54,7 +54,7 @@ Public Class labo_fraz
         End If
 
         ' Resolve stays disabled until a radio button or input box changes, also after the
-        ' non-integer message below.
+        ' non-integer and zero denominator messages below.
         crisolvi.Enabled = False
         csemplifica.Enabled = True
 
@@ -65,6 +65,9 @@ Public Class labo_fraz
 
         If a <> Int(a) Or b <> Int(b) Or c <> Int(c) Or d <> Int(d) Then
             MsgBox("Attention. The value inserted in one or more text case is not integer. Please insert also integer values.", vbExclamation, "Error")
+            Exit Sub
+        ElseIf b = 0 Or d = 0 Then
+            MsgBox("Attention. A denominator can't be 0. Please insert another value.", vbExclamation, "Error")
             Exit Sub
         End If
 
@@ -168,14 +171,14 @@ Public Class labo_fraz
         End If
         mcd2 = 0
         cont = 0
-        ' Tries every divisor from 1 to min and keeps the last common one, e.g. 6/8 gives mcd2 = 2
-        ' and so 3/4.
+        ' Tries every divisor from 1 to the size of min and keeps the last common one, e.g. 6/8
+        ' gives mcd2 = 2 and so 3/4.
         Do
             cont = cont + 1
             If a Mod cont = 0 And b Mod cont = 0 Then
                 mcd2 = cont
             End If
-        Loop Until cont > min
+        Loop Until cont > Math.Abs(min)
 
         tris.Text = a / mcd2
         tris2.Text = b / mcd2

@@ -155,10 +155,10 @@ Public Class simple
             MsgBox("The value in the text case is not valid. Please insert a valid value.", MsgBoxStyle.Exclamation, "Error")
         Else
             Call punto()
-            ' Each scaling button replaces the display directly without "=", and it also
-            ' overwrites a, the first operand of any pending operation.
-            a = Val(DisplayBox.Text)
-            DisplayBox.Text = a / 10
+            ' Each scaling button replaces the display directly without "=", and leaves a, the
+            ' first operand of any pending operation, as it is.
+            d = Val(DisplayBox.Text)
+            DisplayBox.Text = d / 10
         End If
     End Sub
 
@@ -170,8 +170,8 @@ Public Class simple
             MsgBox("The value in the text case is not valid. Please insert an valid value.", MsgBoxStyle.Exclamation, "Error")
         Else
             Call punto()
-            a = Val(DisplayBox.Text)
-            DisplayBox.Text = a * a
+            d = Val(DisplayBox.Text)
+            DisplayBox.Text = d * d
         End If
     End Sub
 
@@ -183,9 +183,9 @@ Public Class simple
             MsgBox("The value in the text case is not valid. Please insert an valid value.", MsgBoxStyle.Exclamation, "Error")
         Else
             Call punto()
-            a = Val(DisplayBox.Text)
+            d = Val(DisplayBox.Text)
             ' Math.Sqrt of a negative number returns NaN rather than throwing.
-            DisplayBox.Text = Math.Sqrt(a)
+            DisplayBox.Text = Math.Sqrt(d)
         End If
     End Sub
 
@@ -197,8 +197,8 @@ Public Class simple
             MsgBox("The value in the text case is not valid. Please insert a valid value.", MsgBoxStyle.Exclamation, "Error")
         Else
             Call punto()
-            a = Val(DisplayBox.Text)
-            DisplayBox.Text = a / 100
+            d = Val(DisplayBox.Text)
+            DisplayBox.Text = d / 100
         End If
     End Sub
 
@@ -210,8 +210,8 @@ Public Class simple
             MsgBox("The value in the text case is not valid. Please insert a valid value.", MsgBoxStyle.Exclamation, "Error")
         Else
             Call punto()
-            a = Val(DisplayBox.Text)
-            DisplayBox.Text = a / 1000
+            d = Val(DisplayBox.Text)
+            DisplayBox.Text = d / 1000
         End If
     End Sub
 

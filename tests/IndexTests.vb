@@ -76,6 +76,8 @@ Public Class IndexTests
                    Assert.Equal("2", Calcola(f, "17", f.cresto, "5", f.cuguale))
                    Assert.Equal("6", Calcola(f, "12", f.cmcd, "18", f.cuguale))
                    Assert.Equal("12", Calcola(f, "4", f.cmcm, "6", f.cuguale))
+                   Assert.Equal("1", Calcola(f, "8", f.cmcd, "9", f.cuguale))
+                   Assert.Equal({"Insert an integer positive value"}, UI.Messages(Sub() Calcola(f, "4", f.cmcm, "0", f.cuguale)))
                    Assert.Equal({"Insert an integer value"}, UI.Messages(Sub() Calcola(f, "2", f.cenne, "0.5", f.cuguale)))
                    Assert.Equal({"Insert an integer value."}, UI.Messages(Sub() Premi(f, "2.5", f.cenne)))
                    Assert.Equal({"Insert an integer positive value"}, UI.Messages(Sub() Premi(f, "2.5", f.cmcd)))
@@ -112,6 +114,9 @@ Public Class IndexTests
                    Assert.Equal("0.25", Premi(f, "4", f.cunosux))
                    f.cunosux.PerformClick()
                    Assert.Equal("4", f.tuno.Text)
+                   Premi(f, "5", f.csomma)
+                   Premi(f, "3", f.cquadrato)
+                   Assert.Equal("14", Premi(f, f.tuno.Text, f.cuguale))
                End Sub)
     End Sub
 
@@ -145,6 +150,7 @@ Public Class IndexTests
                    Assert.Equal("Prime Number", Premi(f, "1", f.canalisi))
                    Assert.Equal({"Insert an integer positive value"}, UI.Messages(Sub() Premi(f, "-4", f.cdiv)))
                    Assert.Equal({"Insert an integer positive value"}, UI.Messages(Sub() Premi(f, "2.5", f.cscomp)))
+                   Assert.Equal({"Insert an integer positive value"}, UI.Messages(Sub() Premi(f, "0", f.cscomp)))
                End Sub)
     End Sub
 

@@ -17,9 +17,12 @@ Public Class WindowTests
                    f.DisplayBox.Text = "3"
                    f.cuguale.PerformClick()
                    Assert.Equal("8", f.DisplayBox.Text)
+                   f.csomma.PerformClick()
                    f.DisplayBox.Text = "2,5"
                    f.cdieci.PerformClick()
                    Assert.Equal("0.25", f.DisplayBox.Text)
+                   f.cuguale.PerformClick()
+                   Assert.Equal("8.25", f.DisplayBox.Text)
                    For Each caso In {({"x", "12"}), ({"\", "3"}), ({"-", "4"})}
                        f.DisplayBox.Text = "6"
                        UI.Digita(f.DisplayBox, caso(0))
@@ -59,6 +62,11 @@ Public Class WindowTests
                    f.csemplifica.PerformClick()
                    Assert.Equal("1/2", f.tris.Text & "/" & f.tris2.Text)
                    Assert.Equal("4/6", Frazione(f, f.rdivisione, "1", "2", "3", "4"))
+                   Assert.Equal("-2/4", Frazione(f, f.rsottrazione, "1", "4", "3", "4"))
+                   f.csemplifica.PerformClick()
+                   Assert.Equal("-1/2", f.tris.Text & "/" & f.tris2.Text)
+                   Assert.Equal({"Attention. A denominator can't be 0. Please insert another value."},
+                                UI.Messages(Sub() Frazione(f, f.rsomma, "1", "2", "1", "0")))
                    Assert.Equal({"Attention. The value inserted in one or more text case is not integer. Please insert also integer values."},
                                 UI.Messages(Sub() Frazione(f, f.rsomma, "1.5", "2", "1", "3")))
                    Assert.Equal({"Attention. One o more of the text case are emplity. Insert a value."},
@@ -184,6 +192,7 @@ Public Class WindowTests
                    Assert.Equal("Analyzed number: 2.5" & vbCrLf & "Decimal Number" & vbCrLf, analizza("2,5"))
                    Assert.Equal("Analyzed number: -3" & vbCrLf & "Integer Number" & vbCrLf & "Negative Number" & vbCrLf, analizza("-3"))
                    Assert.Equal("Unable to do the analysis", analizza("1"))
+                   Assert.Equal("Unable to do the analysis", analizza("10000000000000000000"))
                    Assert.Equal({"The value of the text case is not valid. Please insert a numerical value."}, UI.Messages(Sub() analizza("x")))
                End Sub)
     End Sub
