@@ -13,31 +13,31 @@ Public Class simplify
         ElseIf Fix(tris.Text) <> Val(tris.Text) Or Fix(tris2.Text) <> Val(tris2.Text) Then
             MsgBox("You can't insert decimal values but only integer ones", MsgBoxStyle.Exclamation, "Error")
         Else
-            Dim numerot As Long = Val(tris.Text)
-            Dim numerot2 As Long = Val(tris2.Text)
+            Dim numeratore As Long = Val(tris.Text)
+            Dim denominatore As Long = Val(tris2.Text)
             Dim maxv As Long
             Dim minv As Long
-            If (numerot > numerot2) Then
-                maxv = numerot
-                minv = numerot2
+            If (numeratore > denominatore) Then
+                maxv = numeratore
+                minv = denominatore
             Else
-                maxv = numerot2
-                minv = numerot
+                maxv = denominatore
+                minv = numeratore
             End If
-            Dim mak As Long = 0
+            Dim mcd As Long = 0
             Dim div As Long = 0
-            ' Trial division: mak ends as the largest divisor of both, e.g. 12 and 18 give 6,
+            ' Trial division: mcd ends as the largest divisor of both, e.g. 12 and 18 give 6,
             ' shown as 2/3.
             While (div <= minv)
                 ' Incrementing first keeps Mod from ever dividing by zero.
                 div = div + 1
-                If ((numerot Mod div = 0) And (numerot2 Mod div = 0)) Then
-                    mak = div
+                If ((numeratore Mod div = 0) And (denominatore Mod div = 0)) Then
+                    mcd = div
                 End If
             End While
-            ' Both inputs are positive, so mak is at least 1.
-            LRIS.Text = (CType(numerot, Double)) / (CType(mak, Double))
-            LRIS2.Text = (CType(numerot2, Double)) / (CType(mak, Double))
+            ' Both inputs are positive, so mcd is at least 1.
+            LRIS.Text = numeratore / mcd
+            LRIS2.Text = denominatore / mcd
         End If
     End Sub
 
