@@ -44,7 +44,7 @@ Public Class labo_fraz
         Me.Close()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles crisolvi.Click
+    Private Sub crisolvi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles crisolvi.Click
         If tuno.Text = "" Or tdue.Text = "" Or ttre.Text = "" Or tquattro.Text = "" Then
             MsgBox("Attention. One o more of the text case are emplity. Insert a value.", vbExclamation, "Error")
             Exit Sub
