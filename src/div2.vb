@@ -51,7 +51,7 @@ Public Class div2
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim t1, t2 As String
-        Dim dividendo, divisore, div, qb, ibd, xio, resto, pb As Long
+        Dim dividendo, divisore, passo, lunghezza, prodotto, quoziente, resto, valore As Long
 
         If TUNO.Text = "" Or tdue.Text = "" Then  'if on of th boxes is empty, send a message that helps the user to correct the error
             MsgBox("One or more text cases are empty. Please insert a value", MsgBoxStyle.Exclamation, "Error")
@@ -94,40 +94,40 @@ Public Class div2
         t1 = CStr(dividendo)
         n = Len(t1)
 
-        ' cont is where the current piece of the dividend starts, qb its length, pb its value; div
-        ' counts the steps, one for each digit.
+        ' cont is where the current piece of the dividend starts, lunghezza its length, valore its
+        ' value; passo counts the steps, one for each digit.
         cont = 1
-        qb = 1
+        lunghezza = 1
 
-        t1 = Mid(CStr(dividendo), cont, qb)
-        pb = Val(t1)
+        t1 = Mid(CStr(dividendo), cont, lunghezza)
+        valore = Val(t1)
 
-        div = 1
+        passo = 1
 
         Do
-            If pb < divisore Then
-                qb = qb + 1
-                t1 = CStr(pb) & Mid(CStr(dividendo), cont + qb - 1, 1)
-                pb = Val(t1)
+            If valore < divisore Then
+                lunghezza = lunghezza + 1
+                t1 = CStr(valore) & Mid(CStr(dividendo), cont + lunghezza - 1, 1)
+                valore = Val(t1)
 
-                div = div + 1
+                passo = passo + 1
             Else
                 ' Example for 125 : 5. The piece 12 gives 10, then 25 gives 25, and the remainders
                 ' shown are 25 and 0.
-                xio = Int(pb / divisore)
-                ibd = xio * divisore
-                resto = pb Mod divisore
-                div = div + 1
-                qb = 1
-                cont = div
+                quoziente = Int(valore / divisore)
+                prodotto = quoziente * divisore
+                resto = valore Mod divisore
+                passo = passo + 1
+                lunghezza = 1
+                cont = passo
 
                 ' On the last step Mid starts past the end and returns "", so only the remainder
                 ' is shown.
-                t2 = CStr(resto) & Mid(CStr(dividendo), cont, qb)
-                pb = Val(t2)
-                lris.Text = lris.Text & vbNewLine & ibd & vbNewLine & "----" & vbNewLine & " " & t2
+                t2 = CStr(resto) & Mid(CStr(dividendo), cont, lunghezza)
+                valore = Val(t2)
+                lris.Text = lris.Text & vbNewLine & prodotto & vbNewLine & "----" & vbNewLine & " " & t2
 
             End If
-        Loop Until div = n + 1
+        Loop Until passo = n + 1
     End Sub
 End Class
