@@ -820,10 +820,10 @@ Public Class index
         Dim testo As String = st.ReadToEnd
         st.Close()
         Kill(Application.StartupPath & "\version.pc")
-        Dim disturbo As Integer = Int(testo)
-        Dim disturbo2 As Integer
-        disturbo2 = Val(Application.ProductVersion)
-        If disturbo > disturbo2 Then
+        Dim versioneonline As Integer = Int(testo)
+        Dim versione As Integer
+        versione = Val(Application.ProductVersion)
+        If versioneonline > versione Then
             Dim scelta As MsgBoxResult
             scelta = MsgBox("A new version of the program is online. Do you want to download it ?", vbQuestion + vbYesNo + vbCritical, "Info")
             If scelta = vbYes Then
