@@ -97,8 +97,8 @@ Public Class analisi
                     'trovo il numero primo del numero selezionato
                     'mostro quindi i suoi fattori di scomposizione
                     ResultLabel.Text = ResultLabel.Text & "Positive Number" & ControlChars.NewLine &
-                    "Dividing of the number: " & ListDivisors((n)) & ControlChars.NewLine &
-                    "Type of the number:" & primo((n)) & ControlChars.NewLine &
+                    "Dividing of the number: " & ListDivisors(n) & ControlChars.NewLine &
+                    "Type of the number:" & primo(n) & ControlChars.NewLine &
                     "Decomposition to factors first: " & scomp(n) & ControlChars.NewLine
                     ' Whole numbers up to 6, all below 2π, are taken as radians.
                     If n < 6.28 Or n = 6.28 Then

@@ -34,8 +34,7 @@ Public Class index
                 testo = Mid(stringa, 1, cont - 1)
                 Dim carattere As String = Mid(stringa, cont, 1)
                 If (carattere = ",") Then
-                    Dim testo2 = testo & "." & Mid(stringa, cont + 1, n - cont)
-                    tuno.Text = testo2
+                    tuno.Text = testo & "." & Mid(stringa, cont + 1, n - cont)
                     Exit Do
                 End If
                 cont = cont + 1

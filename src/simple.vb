@@ -27,8 +27,7 @@ Public Class simple
                 If carattere = "," Then
                     ' With "12,5" the comma is at cont 3: prima is "12" and the tail is Mid from 4
                     ' for n - cont = 1 character, giving "12.5".
-                    Dim risultato As String = prima & "." & Mid(testo, cont + 1, n - cont)
-                    DisplayBox.Text = risultato
+                    DisplayBox.Text = prima & "." & Mid(testo, cont + 1, n - cont)
                     Exit Do
                 End If
                 cont = cont + 1
